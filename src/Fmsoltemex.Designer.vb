@@ -247,7 +247,6 @@ Partial Class Fmsoltemex
         '
         Me.TextBox3.BackColor = System.Drawing.SystemColors.Window
         Me.TextBox3.Location = New System.Drawing.Point(6, 231)
-        Me.TextBox3.Multiline = True
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextBox3.ReadOnly = True

@@ -4,6 +4,7 @@ Public Class DisplayTests
     <Fact>
     Public Sub ShowAnswerTogglesCaptionAndMask()
         Dim Main = Start()
+        Assert.False(Main.TextBox3.Multiline)
 
         Main.Button5.PerformClick()
         Assert.Equal("隐藏谜底", Main.Button5.Text)
