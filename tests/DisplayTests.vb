@@ -37,8 +37,4 @@ Public Class DisplayTests
         Assert.True(Main.Timer1.Enabled)
     End Sub
 
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        GetType(LinkLabel).GetMethod(Method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, {Args})
-    End Sub
-
 End Class
