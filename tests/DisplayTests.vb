@@ -16,19 +16,19 @@ Public Class DisplayTests
     End Sub
 
     ''' <summary>
-    ''' The first tick shows the text Load put up, the second moves on; hovering pauses the timer
-    ''' and leaving resumes it.
+    ''' Load starts Timer1; the test stops it and raises its ticks itself. The first tick keeps the
+    ''' text Load put up, the second moves on; hovering pauses the timer and leaving resumes it.
     ''' </summary>
     <Fact>
     Public Sub LinkLabelMovesOnAndPausesWhileHovered()
         Dim Main = Start()
-        Main.Timer1.Interval = 50
+        Assert.True(Main.Timer1.Enabled)
+        Main.Timer1.Stop()
+        Dim Tick = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main.Timer1, {EventArgs.Empty})
 
-        Dim Until = Now.AddSeconds(5)
-        Do While Main.LinkLabel1.Text = "奥运珍藏版DVD低价首发" AndAlso Now < Until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
+        Tick()
+        Assert.Equal("奥运珍藏版DVD低价首发", Main.LinkLabel1.Text)
+        Tick()
         Assert.Equal("哈利波特7--50元我们找您钱", Main.LinkLabel1.Text)
 
         Raise(Main.LinkLabel1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
