@@ -24,11 +24,10 @@ Public Class DisplayTests
         Dim Main = Start()
         Assert.True(Main.Timer1.Enabled)
         Main.Timer1.Stop()
-        Dim Tick = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main.Timer1, {EventArgs.Empty})
 
-        Tick()
+        Raise(Main.Timer1, "OnTick", EventArgs.Empty)
         Assert.Equal("奥运珍藏版DVD低价首发", Main.LinkLabel1.Text)
-        Tick()
+        Raise(Main.Timer1, "OnTick", EventArgs.Empty)
         Assert.Equal("哈利波特7--50元我们找您钱", Main.LinkLabel1.Text)
 
         Raise(Main.LinkLabel1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
