@@ -818,6 +818,8 @@ Public Class Fmsoltemex
                 Process.Start("http://c.heima8.com/pv/pointer.htm?adid=20164&wsid=YOUR_SITE_ID&durl=http%3A%2F%2Fs.click.taobao.com%2Ft_1%3Fi%3Dqv4yMYWOR6KtbQ%253D%253D%26p%3Dmm_YOUR_PID_0_0%26n%3D10%26u%3DYOUR_SITE_ID")
             Case "09韩版女鞋李孝利休闲鞋全白色高帮女鞋 有男鞋可配搭情侣鞋 特价"
                 Process.Start("http://c.heima8.com/pv/pointer.htm?adid=20164&wsid=YOUR_SITE_ID&durl=http%3A%2F%2Fs.click.taobao.com%2Ft_1%3Fi%3Dqv46VPcQ3i7k%26p%3Dmm_YOUR_PID_0_0%26n%3D10%26u%3DYOUR_SITE_ID")
+            Case "四冠鞋神 Mr.ing最新夏日凉爽懒人套脚式透气抗震休闲鞋091黑色"
+                Process.Start("http://c.heima8.com/pv/pointer.htm?adid=20164&wsid=YOUR_SITE_ID&durl=http%3A%2F%2Fs.click.taobao.com%2Ft_1%3Fi%3DqXKYyI83IA4WJA%253D%253D%26p%3Dmm_YOUR_PID_0_0%26n%3D10%26u%3DYOUR_SITE_ID")
             Case "TF热卖/Tiffany蒂凡尼/925纯银/不满包退/全水滴手链"
                 Process.Start("http://c.heima8.com/pv/pointer.htm?adid=20164&wsid=YOUR_SITE_ID&durl=http%3A%2F%2Fs.click.taobao.com%2Ft_1%3Fi%3DqvVmmVV2HgWOXg%253D%253D%26p%3Dmm_YOUR_PID_0_0%26n%3D10%26u%3DYOUR_SITE_ID")
             Case "七夕特供 浪漫满屋Tiffany蒂凡尼/包退/情侣心扉项链 宋慧乔"
