@@ -276,8 +276,8 @@ Public Class Fmsoltemex
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        Dim MyConn As New OleDbConnection(ConnString)
         Try
-            Dim MyConn As New OleDbConnection(ConnString)
             MyConn.Open()
             Dim MySQLCommand As New OleDbCommand
             Dim Txt1 = TextBox1.Text
@@ -312,6 +312,7 @@ Public Class Fmsoltemex
             Dialog1.OK_Button.Top = Dialog1.TableLayoutPanel1.Top + 1
             Dialog1.Show()
         Catch ex As Exception
+            MyConn.Close()
             Dialog1.TextBox1.Text = ex.Message
             Dialog1.TextBox1.Height = 15
             Dialog1.TextBox1.Width = 158
