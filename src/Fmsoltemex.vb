@@ -280,15 +280,12 @@ Public Class Fmsoltemex
         Try
             MyConn.Open()
             Dim MySQLCommand As New OleDbCommand
-            Dim Txt1 = TextBox1.Text
-            Dim Txt2 = TextBox2.Text
-            Dim Txt3 = TextBox3.Text
             ' OLE DB binds the ? markers by position and ignores the parameter names. The three
             ' AddWithValue calls must stay in the same order as the column list.
             MySQLCommand.CommandText = "Insert Into Riddle (RiddleTopic,HeadMystery,Answer) Values (?, ?, ?)"
-            MySQLCommand.Parameters.AddWithValue("@RiddleTopic", Txt1)
-            MySQLCommand.Parameters.AddWithValue("@HeadMystery", Txt2)
-            MySQLCommand.Parameters.AddWithValue("@Answer", Txt3)
+            MySQLCommand.Parameters.AddWithValue("@RiddleTopic", TextBox1.Text)
+            MySQLCommand.Parameters.AddWithValue("@HeadMystery", TextBox2.Text)
+            MySQLCommand.Parameters.AddWithValue("@Answer", TextBox3.Text)
             MySQLCommand.Connection = MyConn
             MySQLCommand.ExecuteNonQuery()
             MyConn.Close()
