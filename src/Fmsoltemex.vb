@@ -17,7 +17,7 @@ Public Class Fmsoltemex
     ''' each label, so the first tick changes nothing visible.
     ''' </summary>
     Dim i, j, k As Integer
-    Dim ss, xz, xx As String
+    Dim xz, xx As String
     Dim s1 As Object
     Dim Apppath As Object = Application.StartupPath
     ''' <summary>
