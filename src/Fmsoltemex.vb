@@ -17,8 +17,8 @@ Public Class Fmsoltemex
     ''' each label, so the first tick changes nothing visible.
     ''' </summary>
     Dim i, j, k As Integer
-    Dim xz, xx As String
-    Dim s1 As Object
+    Dim SearchBy, MatchMode As String
+    Dim SearchColumn As Object
     Dim Apppath As Object = Application.StartupPath
     ''' <summary>
     ''' The trailing semicolon ends the Data Source key. The connection string appends the password
@@ -188,13 +188,13 @@ Public Class Fmsoltemex
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         GroupBox1.Text = "搜索结果"
-        ' xx and s1 come from the two combo boxes. If xx is neither value, no query runs and
-        ' ListBox1 keeps its old contents under the new title.
-        Select Case xx
+        ' MatchMode and SearchColumn come from the two combo boxes. If MatchMode is neither value, no
+        ' query runs and ListBox1 keeps its old contents under the new title.
+        Select Case MatchMode
             Case "精确"
-                FillListBox("Select * from Riddle where " & s1 & " = '" & Replace(Me.TextBox4.Text, "'", "''") & "'")
+                FillListBox("Select * from Riddle where " & SearchColumn & " = '" & Replace(Me.TextBox4.Text, "'", "''") & "'")
             Case "模糊"
-                FillListBox("Select * from Riddle where " & s1 & " like '%" & Replace(Me.TextBox4.Text, "'", "''") & "%'")
+                FillListBox("Select * from Riddle where " & SearchColumn & " like '%" & Replace(Me.TextBox4.Text, "'", "''") & "%'")
         End Select
         ' FillListBox selects nothing, so the first hit is loaded explicitly. With no hits, the
         ' detail boxes keep the previous riddle.
@@ -212,27 +212,27 @@ Public Class Fmsoltemex
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        xz = ComboBox1.Text
+        SearchBy = ComboBox1.Text
         ' TextBox4 stays disabled until a search field is chosen, and ComboBox2 stays disabled
-        ' until TextBox4 has text. Through this chain s1 is always set before Button3 can be
-        ' enabled.
-        If xz = "按谜面搜索" Or xz = "按谜底搜索" Then
+        ' until TextBox4 has text. Through this chain SearchColumn is always set before Button3 can
+        ' be enabled.
+        If SearchBy = "按谜面搜索" Or SearchBy = "按谜底搜索" Then
             TextBox4.Enabled = True
         End If
-        Select Case xz
+        Select Case SearchBy
             Case "按谜面搜索"
-                s1 = "RiddleTopic"
+                SearchColumn = "RiddleTopic"
             Case "按谜底搜索"
-                s1 = "Answer"
+                SearchColumn = "Answer"
         End Select
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        xx = ComboBox2.Text
+        MatchMode = ComboBox2.Text
         ' And binds tighter than Or. This reads as 精确, or (模糊 with text and topic search), or
         ' answer search. Choosing 精确, or having answer search selected, enables the button without
         ' the other checks.
-        If xx = "精确" Or xx = "模糊" And TextBox4.Text > "" And xz = "按谜面搜索" Or xz = "按谜底搜索" Then
+        If MatchMode = "精确" Or MatchMode = "模糊" And TextBox4.Text > "" And SearchBy = "按谜面搜索" Or SearchBy = "按谜底搜索" Then
             Me.Button3.Enabled = True
         End If
     End Sub
