@@ -300,7 +300,7 @@ Public Class Fmsoltemex
             Dialog1.TextBox1.Width = 158
             ' Worked size: a 158×15 text box gives a dialog of 173×101. The button panel sits at
             ' Left 158/2+10 = 89 and Top TextBox1.Top+20. The same layout is repeated in the Catch
-            ' block and in ts.
+            ' block and in ShowNotProvided.
             Dialog1.Height = Dialog1.TextBox1.Height + 86
             Dialog1.Width = Dialog1.TextBox1.Width + 15
             Dialog1.TableLayoutPanel1.Left = (Dialog1.TextBox1.Width / 2) + 10
@@ -389,11 +389,11 @@ Public Class Fmsoltemex
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ts()
+        ShowNotProvided()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ts()
+        ShowNotProvided()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -519,7 +519,7 @@ Public Class Fmsoltemex
     ''' Shows Msgx in Dialog1 for both Button6 and Button8. Msgx also feeds the database password,
     ''' so its text cannot be edited for display alone.
     ''' </summary>
-    Private Sub ts()
+    Private Sub ShowNotProvided()
         Dialog1.TextBox1.Text = Msgx
         Dialog1.TextBox1.Height = 15
         Dialog1.TextBox1.Width = 158
