@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class Fmsoltemex
 
-    Dim strvalue, lzdm, lzmm, lzdm1 As String
+    Dim LinkText1, LinkText2, lzmm, LinkText3 As String
     Dim msg3 As String = "service@riddles.example"
     Dim msg1 As String = "http://www.riddles.example"
     Dim Msg2 As String = "程序已经损坏，重新安装！"
@@ -332,42 +332,42 @@ Public Class Fmsoltemex
         i = i + 1
         Select Case i
             Case 1
-                strvalue = "奥运珍藏版DVD低价首发"
+                LinkText1 = "奥运珍藏版DVD低价首发"
             Case 2
-                strvalue = "哈利波特7--50元我们找您钱"
+                LinkText1 = "哈利波特7--50元我们找您钱"
             Case 3
-                strvalue = "给你一身鸡皮疙瘩 惊险悬念 28折"
+                LinkText1 = "给你一身鸡皮疙瘩 惊险悬念 28折"
             Case 4
-                strvalue = "泡沫仿真手工模型 全场5折"
+                LinkText1 = "泡沫仿真手工模型 全场5折"
             Case 5
-                strvalue = "明朝那些事肆7折热销中"
+                LinkText1 = "明朝那些事肆7折热销中"
             Case 6
-                strvalue = "天下霸唱、南派三步、未六羊盗墓高手齐集一堂"
+                LinkText1 = "天下霸唱、南派三步、未六羊盗墓高手齐集一堂"
             Case 7
-                strvalue = "427城市送货上门，64城市货到付款"
+                LinkText1 = "427城市送货上门，64城市货到付款"
             Case 8
-                strvalue = "品三国（下）7折疯狂热卖中"
+                LinkText1 = "品三国（下）7折疯狂热卖中"
             Case 9
-                strvalue = "外研社图书专场8折促销"
+                LinkText1 = "外研社图书专场8折促销"
             Case 10
-                strvalue = "北京地区75所高校和科研院所免配送费"
+                LinkText1 = "北京地区75所高校和科研院所免配送费"
             Case 11
-                strvalue = "Java编程思想（英文第4版）78折火热订购"
+                LinkText1 = "Java编程思想（英文第4版）78折火热订购"
             Case 12
-                strvalue = "中国图书网58万种现货图书，品种最全的网上书店"
+                LinkText1 = "中国图书网58万种现货图书，品种最全的网上书店"
             Case 13
-                strvalue = "到中国图书网找书，应有尽有！"
+                LinkText1 = "到中国图书网找书，应有尽有！"
             Case 14
-                strvalue = "北京五环内送货上门以及外地邮寄订单金额超过100元免配送费啦"
+                LinkText1 = "北京五环内送货上门以及外地邮寄订单金额超过100元免配送费啦"
             Case 15
-                strvalue = "中国图书网再掀读书热潮。好书6折起"
+                LinkText1 = "中国图书网再掀读书热潮。好书6折起"
             Case 16
-                strvalue = "考研69折热卖中"
+                LinkText1 = "考研69折热卖中"
             Case 17
-                strvalue = "2万种特价书28折抢购"
+                LinkText1 = "2万种特价书28折抢购"
 
         End Select
-        Me.LinkLabel1.Text = strvalue
+        Me.LinkLabel1.Text = LinkText1
     End Sub
 
     ''' <summary>
@@ -541,42 +541,42 @@ Public Class Fmsoltemex
         j = j + 1
         Select Case j
             Case 1
-                lzdm = "五皇冠 牛来香 特纯酥脆奶泡 奶酥脆 店内招牌食品~！150g 特价"
+                LinkText2 = "五皇冠 牛来香 特纯酥脆奶泡 奶酥脆 店内招牌食品~！150g 特价"
             Case 2
-                lzdm = "五皇冠 牛来香 ★天然草原食品★手工咖啡蜂蜜奶酪 250g 特价"
+                LinkText2 = "五皇冠 牛来香 ★天然草原食品★手工咖啡蜂蜜奶酪 250g 特价"
             Case 3
-                lzdm = "5钻推荐_Bodycare野葛根软胶囊_天然丰胸食品_安全、健康"
+                LinkText2 = "5钻推荐_Bodycare野葛根软胶囊_天然丰胸食品_安全、健康"
             Case 4
-                lzdm = "皇冠 植物藻类提取物 天然健康食品  特价"
+                LinkText2 = "皇冠 植物藻类提取物 天然健康食品  特价"
             Case 5
-                lzdm = "牛来香 清醇羊奶干 最好吃的奶酪 浓香清甜 零食食品新秀250g"
+                LinkText2 = "牛来香 清醇羊奶干 最好吃的奶酪 浓香清甜 零食食品新秀250g"
             Case 6
-                lzdm = "蒙古奶酪第一店 酸奶奶酥 软滑细腻 展现奶酪经典 休闲零食食品"
+                LinkText2 = "蒙古奶酪第一店 酸奶奶酥 软滑细腻 展现奶酪经典 休闲零食食品"
             Case 7
-                lzdm = "◆教你十招辨真假◆原单法国鳄鱼Lacoste POLO衫短袖T恤"
+                LinkText2 = "◆教你十招辨真假◆原单法国鳄鱼Lacoste POLO衫短袖T恤"
             Case 8
-                lzdm = "【单品销售冠军】独家首推40色法国鳄鱼lacoste情侣款短袖T恤"
+                LinkText2 = "【单品销售冠军】独家首推40色法国鳄鱼lacoste情侣款短袖T恤"
             Case 9
-                lzdm = "Dior Homme迪奥韩版男装09爆款百搭纯棉休闲运动裤子 黑/灰/红"
+                LinkText2 = "Dior Homme迪奥韩版男装09爆款百搭纯棉休闲运动裤子 黑/灰/红"
             Case 10
-                lzdm = "皇冠 盒装正品 LACOSTE法国鳄鱼T恤/短袖 3码合1 买就送zippo"
+                LinkText2 = "皇冠 盒装正品 LACOSTE法国鳄鱼T恤/短袖 3码合1 买就送zippo"
             Case 11
-                lzdm = "三皇冠独家首推 09新款法国鳄鱼Lacoste短袖T恤 有男女款40色入"
+                LinkText2 = "三皇冠独家首推 09新款法国鳄鱼Lacoste短袖T恤 有男女款40色入"
             Case 12
-                lzdm = "四冠鞋神 Mr.ing最新夏日凉爽懒人套脚式透气抗震休闲鞋091黑色"
+                LinkText2 = "四冠鞋神 Mr.ing最新夏日凉爽懒人套脚式透气抗震休闲鞋091黑色"
             Case 13
-                lzdm = "【591mmm夏热爆款】09夏季 松紧双用个性露趾 休闲沙滩凉鞋8002黑"
+                LinkText2 = "【591mmm夏热爆款】09夏季 松紧双用个性露趾 休闲沙滩凉鞋8002黑"
             Case 14
-                lzdm = "Dior Homme/迪奥韩版男鞋09夏装凉爽透气个性时尚休闲鞋 2色入"
+                LinkText2 = "Dior Homme/迪奥韩版男鞋09夏装凉爽透气个性时尚休闲鞋 2色入"
             Case 15
-                lzdm = "Mr.ing 爆卖中原创韩国顶尖设计 09时尚款软牛皮透气休闲鞋060"
+                LinkText2 = "Mr.ing 爆卖中原创韩国顶尖设计 09时尚款软牛皮透气休闲鞋060"
             Case 16
-                lzdm = "591mmm品牌在网络卖疯了 09夏 渐变特效 简约 休闲鞋 110灰"
+                LinkText2 = "591mmm品牌在网络卖疯了 09夏 渐变特效 简约 休闲鞋 110灰"
             Case 17
-                lzdm = "特价英伦匡威Сonverse时尚个性情侣休闲男鞋女鞋皮鞋 热卖抢购中"
+                LinkText2 = "特价英伦匡威Сonverse时尚个性情侣休闲男鞋女鞋皮鞋 热卖抢购中"
 
         End Select
-        Me.LinkLabel2.Text = lzdm
+        Me.LinkLabel2.Text = LinkText2
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
@@ -735,51 +735,51 @@ Public Class Fmsoltemex
         k = k + 1
         Select Case k
             Case 1
-                lzdm1 = "淘宝搜索"
+                LinkText3 = "淘宝搜索"
             Case 2
-                lzdm1 = "淘宝网"
+                LinkText3 = "淘宝网"
             Case 3
-                lzdm1 = "低价特卖"
+                LinkText3 = "低价特卖"
             Case 4
-                lzdm1 = "凉鞋"
+                LinkText3 = "凉鞋"
             Case 5
-                lzdm1 = "【买2送1】止痒 妊娠纹防护修复用金海棠茶花油"
+                LinkText3 = "【买2送1】止痒 妊娠纹防护修复用金海棠茶花油"
             Case 6
-                lzdm1 = "【十月天使授权】五钻信誉  嫩活亮彩眼部精华液 有防伪"
+                LinkText3 = "【十月天使授权】五钻信誉  嫩活亮彩眼部精华液 有防伪"
             Case 7
-                lzdm1 = "【十月天使授权】五钻信誉  深层保湿凝露 50ML 有防伪"
+                LinkText3 = "【十月天使授权】五钻信誉  深层保湿凝露 50ML 有防伪"
             Case 8
-                lzdm1 = "【十月天使授权】五钻信誉 淘宝先行赔付保障 澄净爽肤水 有防伪"
+                LinkText3 = "【十月天使授权】五钻信誉 淘宝先行赔付保障 澄净爽肤水 有防伪"
             Case 9
-                lzdm1 = "七夕精选 925纯银Tiffany/蒂凡尼-简约心形项链(中)/不满包退"
+                LinkText3 = "七夕精选 925纯银Tiffany/蒂凡尼-简约心形项链(中)/不满包退"
             Case 10
-                lzdm1 = "七夕特供 浪漫满屋Tiffany蒂凡尼/包退/情侣心扉项链 宋慧乔"
+                LinkText3 = "七夕特供 浪漫满屋Tiffany蒂凡尼/包退/情侣心扉项链 宋慧乔"
             Case 11
-                lzdm1 = "TF热卖/Tiffany蒂凡尼/925纯银/不满包退/全水滴手链"
+                LinkText3 = "TF热卖/Tiffany蒂凡尼/925纯银/不满包退/全水滴手链"
             Case 12
-                lzdm1 = "四冠鞋神 Mr.ing最新夏日凉爽懒人套脚式透气抗震休闲鞋091黑色"
+                LinkText3 = "四冠鞋神 Mr.ing最新夏日凉爽懒人套脚式透气抗震休闲鞋091黑色"
             Case 13
-                lzdm1 = "09韩版女鞋李孝利休闲鞋全白色高帮女鞋 有男鞋可配搭情侣鞋 特价"
+                LinkText3 = "09韩版女鞋李孝利休闲鞋全白色高帮女鞋 有男鞋可配搭情侣鞋 特价"
             Case 14
-                lzdm1 = "耐克NIKE  VANDAL女子运动板鞋 全灰白雪公主312492-992女鞋"
+                LinkText3 = "耐克NIKE  VANDAL女子运动板鞋 全灰白雪公主312492-992女鞋"
             Case 15
-                lzdm1 = "双皇冠 专柜正品 耐克 女鞋 时尚日韩风 潮女亲身示范 如假包退"
+                LinkText3 = "双皇冠 专柜正品 耐克 女鞋 时尚日韩风 潮女亲身示范 如假包退"
             Case 16
-                lzdm1 = "09款专柜代购李宁正品运动鞋打折跑步鞋3折李宁男女鞋子A16"
+                LinkText3 = "09款专柜代购李宁正品运动鞋打折跑步鞋3折李宁男女鞋子A16"
             Case 17
-                lzdm1 = "李宁运动鞋专柜代购李宁女鞋李宁板鞋打折09款专柜正品1元骆驼5折"
+                LinkText3 = "李宁运动鞋专柜代购李宁女鞋李宁板鞋打折09款专柜正品1元骆驼5折"
             Case 18
-                lzdm1 = "七夕礼物 夏娃之秀 魔力挺文胸内衣*A罩变C罩 惊爆 65元  0.55kg"
+                LinkText3 = "七夕礼物 夏娃之秀 魔力挺文胸内衣*A罩变C罩 惊爆 65元  0.55kg"
             Case 19
-                lzdm1 = "2周年店庆 夏娃-之秀 魔力-挺文胸内衣 最后100套 特价65元 0.45"
+                LinkText3 = "2周年店庆 夏娃-之秀 魔力-挺文胸内衣 最后100套 特价65元 0.45"
             Case 20
-                lzdm1 = "小胸2倍加厚硅胶 隐形文胸隐形内衣胸贴 婚纱可游泳"
+                LinkText3 = "小胸2倍加厚硅胶 隐形文胸隐形内衣胸贴 婚纱可游泳"
             Case 21
-                lzdm1 = "皇冠卖断货★近万人推荐 侧推丰挺十足系列之  水画美人"
+                LinkText3 = "皇冠卖断货★近万人推荐 侧推丰挺十足系列之  水画美人"
 
 
         End Select
-        Me.LinkLabel3.Text = lzdm1
+        Me.LinkLabel3.Text = LinkText3
     End Sub
 
     Private Sub LinkLabel3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkLabel3.MouseLeave
